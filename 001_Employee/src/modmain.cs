@@ -9,7 +9,6 @@ namespace Employee
         [STAThread]
         public static void Main()
         {
-            bool serialized = true;
             // Create a couple instances
             Division d = new Division();
             // Created second, so this record gets employee number 2 and d gets 1.
@@ -33,7 +32,7 @@ namespace Employee
             {
                 // d2 passes because its names came from the constructor and its division and
                 // months are set just above; leaving either unset skips the dialog.
-                if (d2.Serialize() == serialized)
+                if (d2.Serialize())
                 {
                     showEmployee(ref d2);
                 }

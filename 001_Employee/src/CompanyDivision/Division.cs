@@ -28,10 +28,9 @@ namespace Employee.CompanyDivision
 
         public override bool Serialize()
         {
-            bool resultOfBase = true;
             // Needs a non-empty division, a non-zero month count (negative values pass) and both
             // names set; the base check runs only if the division checks pass.
-            if ((!string.IsNullOrEmpty(m_sDivision) && m_iMonthsInDivision != 0) && base.Serialize() == resultOfBase)
+            if ((!string.IsNullOrEmpty(m_sDivision) && m_iMonthsInDivision != 0) && base.Serialize())
             {
                 return true;
             }
